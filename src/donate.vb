@@ -1,0 +1,2 @@
+Public Class donate
+End Class
