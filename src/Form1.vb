@@ -19,7 +19,7 @@ Public Class Form1
         Try
             ' This removes the file left by an earlier paste. Errors such as a locked file are
             ' ignored.
-            File.Delete(My.Computer.FileSystem.SpecialDirectories.Temp + "\" + My.Settings.TemporaryFile)
+            File.Delete(Path.Combine(My.Computer.FileSystem.SpecialDirectories.Temp, My.Settings.TemporaryFile))
         Catch ex As Exception
 
         End Try
@@ -124,6 +124,8 @@ Public Class Form1
                 If Me.RadioButton3.Checked = False Then
                     ' Exclude limits the clear to the area outside the rounded path. The
                     ' background colour then surrounds the border without covering the picture.
+                    ' The clip is bounded first: libgdiplus excludes nothing from an unbounded one.
+                    g.SetClip(g.VisibleClipBounds)
                     g.SetClip(BorderPath, Drawing2D.CombineMode.Exclude)
                     g.Clear(ColorPicker1.Value)
                     g.DrawImage(c, 0, 0)
@@ -512,7 +514,7 @@ Public Class Form1
                 pathOnly = SelectedPath
             End If
 
-            pathOnly += "\"
+            pathOnly += Path.DirectorySeparatorChar
             fullOutPath = System.IO.Path.GetFileNameWithoutExtension(Soubor)
 
             Select Case OutFileFormat
@@ -646,7 +648,7 @@ Public Class Form1
 
     Private Sub PasteImageFromClipboard()
         Try
-            selected_file = My.Computer.FileSystem.SpecialDirectories.Temp + "\" + My.Settings.TemporaryFile
+            selected_file = Path.Combine(My.Computer.FileSystem.SpecialDirectories.Temp, My.Settings.TemporaryFile)
             ' The pasted image goes to the temp file so that the file-based preview and save path
             ' can load it. With no image on the clipboard this throws, and the paste is silently
             ' dropped.
