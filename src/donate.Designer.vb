@@ -51,7 +51,7 @@ Partial Class donate
         Me.MinimizeBox = False
         Me.Name = "donate"
         Me.ShowInTaskbar = False
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Donate"
         Me.ResumeLayout(False)
 
