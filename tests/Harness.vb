@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ' Drives Form1 the way a user does: opens it, answers its dialogs from a timer, and reads what it shows.
@@ -97,9 +95,20 @@ Public MustInherit Class Harness
         main.GlassButton1.PerformClick()
     End Sub
 
-    Protected Shared Sub SetField(ByVal main As RoundIt.Form1, ByVal name As String, ByVal value As Object)
-        GetType(RoundIt.Form1).GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(main, value)
-    End Sub
+    ' File > Save: fills the save dialog and clicks OK. Returns the folder that the dialog offered.
+    Protected Function SaveAs(ByVal main As RoundIt.Form1, ByVal output As String, ByVal besideSource As Boolean, ByVal format As RoundIt.save_dialog.FileFormat) As String
+        Dim offered As String = ""
+        WhenDialogOpens(Sub(dialog)
+                            Dim save As RoundIt.save_dialog = DirectCast(dialog, RoundIt.save_dialog)
+                            offered = save.TextBox1.Text
+                            save.TextBox1.Text = output
+                            save.CheckBox1.Checked = besideSource
+                            save.ComboBox1.SelectedIndex = format
+                            save.OK_Button.PerformClick()
+                        End Sub)
+        main.SaveToolStripMenuItem.PerformClick()
+        Return offered
+    End Function
 
     Protected Shared Function Preview(ByVal main As RoundIt.Form1) As Bitmap
         Return DirectCast(main.preview_photo.Image, Bitmap)

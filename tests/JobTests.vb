@@ -92,16 +92,7 @@ Public Class JobTests
         Dim output As String = Directory.CreateDirectory(Path.Combine(Folder, "out")).FullName
         Dim main As RoundIt.Form1 = OpenMainForm()
         PickFile(main, photo)
-        Dim offered As String = ""
-        WhenDialogOpens(Sub(dialog)
-                            Dim save As RoundIt.save_dialog = DirectCast(dialog, RoundIt.save_dialog)
-                            offered = save.TextBox1.Text
-                            save.TextBox1.Text = output
-                            save.ComboBox1.SelectedIndex = RoundIt.save_dialog.FileFormat.Png
-                            save.OK_Button.PerformClick()
-                        End Sub)
-        main.SaveToolStripMenuItem.PerformClick()
-        Assert.Equal(Folder, offered)
+        Assert.Equal(Folder, SaveAs(main, output, False, RoundIt.save_dialog.FileFormat.Png))
         Assert.Equal("Finished.", main.status.Text)
         Using saved As Image = Image.FromFile(Path.Combine(output, "photo.png"))
             Assert.Equal(Imaging.ImageFormat.Png, saved.RawFormat)

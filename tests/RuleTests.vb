@@ -90,15 +90,4 @@ Public Class RuleTests
         main.SaveToolStripMenuItem.PerformClick()
         Assert.Equal(output, offered)
     End Sub
-
-    Private Sub SaveAs(ByVal main As RoundIt.Form1, ByVal output As String, ByVal besideSource As Boolean, ByVal format As RoundIt.save_dialog.FileFormat)
-        WhenDialogOpens(Sub(dialog)
-                            Dim save As RoundIt.save_dialog = DirectCast(dialog, RoundIt.save_dialog)
-                            save.TextBox1.Text = output
-                            save.CheckBox1.Checked = besideSource
-                            save.ComboBox1.SelectedIndex = format
-                            save.OK_Button.PerformClick()
-                        End Sub)
-        main.SaveToolStripMenuItem.PerformClick()
-    End Sub
 End Class
