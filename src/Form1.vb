@@ -648,11 +648,12 @@ Public Class Form1
 
     Private Sub PasteImageFromClipboard()
         Try
+            Dim pasted_file As String = Path.Combine(My.Computer.FileSystem.SpecialDirectories.Temp, My.Settings.TemporaryFile)
             ' The pasted image goes to the temp file so that the file-based preview and save path
             ' can load it. With no image on the clipboard this throws, and the paste is silently
             ' dropped, leaving the picked picture selected.
-            Clipboard.GetImage.Save(Path.Combine(My.Computer.FileSystem.SpecialDirectories.Temp, My.Settings.TemporaryFile))
-            selected_file = Path.Combine(My.Computer.FileSystem.SpecialDirectories.Temp, My.Settings.TemporaryFile)
+            Clipboard.GetImage.Save(pasted_file)
+            selected_file = pasted_file
             preview_photo.Image = Clipboard.GetImage
 
             UpdatePreview()
