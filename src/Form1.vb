@@ -77,9 +77,9 @@ Public Class Form1
 
         'create graphic objects
         b = System.Drawing.Image.FromFile(obrazek_file)
-        ' The canvas grows by the border width on every side. Example: an 800x600 photo with a 10
-        ' pixel border gives 820x620. With no border selected, CornersRadius is 0 and the size is
-        ' unchanged.
+        ' The canvas grows by twice the border width in each dimension. Example: an 800x600 photo
+        ' with a 10 pixel border gives 820x620. With no border selected, CornersRadius is 0 and the
+        ' size is unchanged.
         RoundedImage = New Bitmap(b.Width + (2 * CornersRadius), b.Height + (2 * CornersRadius))
         g = Graphics.FromImage(RoundedImage)
         Dim BorderPath As New GraphicsPath  'a path object
@@ -106,7 +106,7 @@ Public Class Form1
                     g.Clear(ColorPicker1.Value)
                 End If
                 g.SetClip(BorderPath)
-                g.DrawImage(b, New Rectangle(CornersRadius, CornersRadius, b.Width, b.Height), 0, 0, b.Width, b.Height, GraphicsUnit.Pixel)
+                g.DrawImage(b, New Rectangle(0, 0, b.Width, b.Height), 0, 0, b.Width, b.Height, GraphicsUnit.Pixel)
             End If
 
             If RadioButton6.Checked = True Then
@@ -125,10 +125,14 @@ Public Class Form1
                     ' Exclude limits the clear to the area outside the rounded path. The
                     ' background colour then surrounds the border without covering the picture.
                     ' The clip is bounded first: libgdiplus excludes nothing from an unbounded one.
+                    ' A copy of c, drawn back at the canvas origin against the transform, then
+                    ' restores the outer half of the border; GDI+ can't draw c onto itself.
                     g.SetClip(g.VisibleClipBounds)
                     g.SetClip(BorderPath, Drawing2D.CombineMode.Exclude)
+                    Dim bordered As Bitmap = DirectCast(c.Clone, Bitmap)
                     g.Clear(ColorPicker1.Value)
-                    g.DrawImage(c, 0, 0)
+                    g.DrawImage(bordered, -CornersRadius, -CornersRadius)
+                    bordered.Dispose()
                 End If
                 ' The clone keeps the returned bitmap valid after c is disposed.
                 RoundedImage = DirectCast(c.Clone, Bitmap)

@@ -83,7 +83,9 @@ Public Class JobTests
         Assert.Equal(New Size(212, 112), shown.Size)
         Assert.Equal(Color.Red.ToArgb(), shown.GetPixel(0, 0).ToArgb())
         AssertColor(Color.Lime, shown.GetPixel(4, 56))
+        AssertColor(Blue, shown.GetPixel(10, 56))
         AssertColor(Blue, shown.GetPixel(106, 56))
+        Assert.Equal(Color.Red.ToArgb(), shown.GetPixel(209, 56).ToArgb())
     End Sub
 
     <Fact>
