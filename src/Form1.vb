@@ -452,7 +452,7 @@ Public Class Form1
             Case MyMode.SingleFile
                 files.Add(selected_file)
             Case MyMode.BatchMode
-
+                If selected_path = "" Then Exit Sub
                 For Each soub As String In Directory.GetFiles(selected_path, My.Settings.AllowedTypes)
                     files.Add(soub)
                 Next

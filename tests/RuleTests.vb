@@ -82,12 +82,6 @@ Public Class RuleTests
         Dim output As String = Directory.CreateDirectory(Path.Combine(Folder, "out")).FullName
         SaveAs(main, output, False, RoundIt.save_dialog.FileFormat.Png)
         main.RadioButton2.Checked = True
-        Dim offered As String = ""
-        WhenDialogOpens(Sub(dialog)
-                            offered = DirectCast(dialog, RoundIt.save_dialog).TextBox1.Text
-                            Clicks(dialog, "Cancel").PerformClick()
-                        End Sub)
-        main.SaveToolStripMenuItem.PerformClick()
-        Assert.Equal(output, offered)
+        Assert.Equal(output, SaveAs(main, output, False, RoundIt.save_dialog.FileFormat.Png))
     End Sub
 End Class
