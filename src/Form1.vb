@@ -86,6 +86,8 @@ Public Class Form1
         Try
             BorderPath = BuildPath(b.Width, b.Height)
             If BorderPath Is Nothing Then
+                g.Dispose()
+                RoundedImage.Dispose()
                 Return b
             End If
 
@@ -114,12 +116,15 @@ Public Class Form1
                 ' The border bitmap adds one more CornersRadius to each dimension. The pen is
                 ' centred on the path, so half of its width falls outside the shape.
                 c = New Bitmap(RoundedImage.Width + CornersRadius, RoundedImage.Height + CornersRadius)
+                g.Dispose()
                 g = Graphics.FromImage(c)
 
                 'Single border
                 g.TranslateTransform(CornersRadius, CornersRadius)
-                g.DrawPath(New Pen(ColorPicker2.Value, CornersRadius), BorderPath)
-                g.FillPath(New SolidBrush(ColorPicker2.Value), BorderPath)
+                Using BorderPen As New Pen(ColorPicker2.Value, CornersRadius), BorderBrush As New SolidBrush(ColorPicker2.Value)
+                    g.DrawPath(BorderPen, BorderPath)
+                    g.FillPath(BorderBrush, BorderPath)
+                End Using
                 g.DrawImage(RoundedImage, CornersRadius, CornersRadius, RoundedImage.Width - (2 * CornersRadius), RoundedImage.Height - (2 * CornersRadius))
                 If Me.RadioButton3.Checked = False Then
                     ' Exclude limits the clear to the area outside the rounded path. The
@@ -135,6 +140,7 @@ Public Class Form1
                     bordered.Dispose()
                 End If
                 ' The clone keeps the returned bitmap valid after c is disposed.
+                RoundedImage.Dispose()
                 RoundedImage = DirectCast(c.Clone, Bitmap)
                 c.Dispose()
 
@@ -146,6 +152,8 @@ Public Class Form1
 
         Catch ex As Exception
             Diagnostics.Debug.WriteLine(ex.Message)
+            g.Dispose()
+            b.Dispose()
         End Try
         ' When drawing throws, the partly drawn bitmap is still returned.
         Return RoundedImage
@@ -404,8 +412,10 @@ Public Class Form1
         preview_photo.SizeMode = PictureBoxSizeMode.Zoom
         Try
             Windows.Forms.Cursor.Current = Cursors.WaitCursor
+            Dim previous As Bitmap = bm
             bm = GetRoundedBitmap(selected_file)
             preview_photo.Image = bm
+            If previous IsNot Nothing Then previous.Dispose()
             Windows.Forms.Cursor.Current = Cursors.Default
         Catch ex As Exception
             Diagnostics.Debug.WriteLine(ex.Message)
