@@ -71,16 +71,16 @@ Public Class Form1
         Dim b As Bitmap
         Dim c As Bitmap = Nothing
         Dim g As Graphics
-        Dim CornersRadius As Integer = Convert.ToInt32(NumericUpDown1.Value)
+        Dim BorderWidth As Integer = Convert.ToInt32(NumericUpDown1.Value)
         ' The no-border option removes the padding as well as the stroke.
-        If RadioButton5.Checked = True Then CornersRadius = 0
+        If RadioButton5.Checked = True Then BorderWidth = 0
 
         'create graphic objects
         b = System.Drawing.Image.FromFile(obrazek_file)
         ' The canvas grows by twice the border width in each dimension. Example: an 800x600 photo
-        ' with a 10 pixel border gives 820x620. With no border selected, CornersRadius is 0 and the
+        ' with a 10 pixel border gives 820x620. With no border selected, BorderWidth is 0 and the
         ' size is unchanged.
-        RoundedImage = New Bitmap(b.Width + (2 * CornersRadius), b.Height + (2 * CornersRadius))
+        RoundedImage = New Bitmap(b.Width + (2 * BorderWidth), b.Height + (2 * BorderWidth))
         g = Graphics.FromImage(RoundedImage)
         Dim BorderPath As New GraphicsPath  'a path object
         Try
@@ -113,19 +113,19 @@ Public Class Form1
 
             If RadioButton6.Checked = True Then
 
-                ' The border bitmap adds one more CornersRadius to each dimension. The pen is
+                ' The border bitmap adds one more BorderWidth to each dimension. The pen is
                 ' centred on the path, so half of its width falls outside the shape.
-                c = New Bitmap(RoundedImage.Width + CornersRadius, RoundedImage.Height + CornersRadius)
+                c = New Bitmap(RoundedImage.Width + BorderWidth, RoundedImage.Height + BorderWidth)
                 g.Dispose()
                 g = Graphics.FromImage(c)
 
                 'Single border
-                g.TranslateTransform(CornersRadius, CornersRadius)
-                Using BorderPen As New Pen(ColorPicker2.Value, CornersRadius), BorderBrush As New SolidBrush(ColorPicker2.Value)
+                g.TranslateTransform(BorderWidth, BorderWidth)
+                Using BorderPen As New Pen(ColorPicker2.Value, BorderWidth), BorderBrush As New SolidBrush(ColorPicker2.Value)
                     g.DrawPath(BorderPen, BorderPath)
                     g.FillPath(BorderBrush, BorderPath)
                 End Using
-                g.DrawImage(RoundedImage, CornersRadius, CornersRadius, RoundedImage.Width - (2 * CornersRadius), RoundedImage.Height - (2 * CornersRadius))
+                g.DrawImage(RoundedImage, BorderWidth, BorderWidth, RoundedImage.Width - (2 * BorderWidth), RoundedImage.Height - (2 * BorderWidth))
                 If Me.RadioButton3.Checked = False Then
                     ' Exclude limits the clear to the area outside the rounded path. The
                     ' background colour then surrounds the border without covering the picture.
@@ -136,7 +136,7 @@ Public Class Form1
                     g.SetClip(BorderPath, Drawing2D.CombineMode.Exclude)
                     Dim bordered As Bitmap = DirectCast(c.Clone, Bitmap)
                     g.Clear(ColorPicker1.Value)
-                    g.DrawImage(bordered, -CornersRadius, -CornersRadius)
+                    g.DrawImage(bordered, -BorderWidth, -BorderWidth)
                     bordered.Dispose()
                 End If
                 ' The clone keeps the returned bitmap valid after c is disposed.
