@@ -165,8 +165,8 @@ Public Class Form1
         ' 2 : round the upper right region
         ' 3 : round the lower left region
         ' 4 : round the lower right region
-        Dim corner_radius As Integer = 0
         Dim corner_diameter As Integer = 0
+        Dim corner_radius As Integer = 0
 
         Dim rect_tl As New Rectangle           ' arc # 1
         Dim rect_tr As New Rectangle           ' arc # 2
@@ -183,20 +183,20 @@ Public Class Form1
                 ' The text is converted to a number at run time, and the result is rounded to
                 ' Integer. Non-numeric text throws here. The catch then leaves path as Nothing,
                 ' and GetRoundedBitmap returns the source image unchanged.
-                corner_radius = (TextBox1.Text * height / 100)
+                corner_diameter = (TextBox1.Text * height / 100)
             Else
-                corner_radius = (TextBox1.Text * width / 100)
+                corner_diameter = (TextBox1.Text * width / 100)
             End If
 
-            ' AddArc draws inside a square of side corner_radius, so each corner circle has radius
-            ' corner_radius / 2, and that is what this value holds. The central strip starts and
-            ' ends there. Example: TextBox1 "10" on an 800x600 picture gives corner_radius 60,
-            ' corner_diameter 30, arc squares of 60x60 and a strip from y 30 with height 540.
-            corner_diameter = Math.Truncate(corner_radius / 2)
+            ' AddArc draws inside a square of side corner_diameter, so each corner circle has radius
+            ' corner_diameter / 2. The central strip starts and ends there. Example: TextBox1 "10" on
+            ' an 800x600 picture gives corner_diameter 60, corner_radius 30, arc squares of 60x60 and
+            ' a strip from y 30 with height 540.
+            corner_radius = Math.Truncate(corner_diameter / 2)
 
 
             'too tight? then bail out
-            If corner_radius = 0 Then
+            If corner_diameter = 0 Then
                 Return Nothing
             End If
 
@@ -205,17 +205,17 @@ Public Class Form1
             'AddArc uses an elliptical corner equal to the rectangle,
             'so a square rectangle gives a circular corner
 
-            rect_tl = New Rectangle(0, 0, corner_radius, corner_radius)
+            rect_tl = New Rectangle(0, 0, corner_diameter, corner_diameter)
             ' The start angles are measured clockwise from the positive x axis: 180 is the left
             ' side, 270 the top, 90 the bottom and 360 the right side. Each arc sweeps 90 degrees
             ' toward the next corner.
-            rect_tr = New Rectangle((width - corner_radius), 0, corner_radius, corner_radius)
-            rect_bl = New Rectangle(0, (height - corner_radius), corner_radius, corner_radius)
-            rect_br = New Rectangle((width - corner_radius), (height - corner_radius), corner_radius, corner_radius)
+            rect_tr = New Rectangle((width - corner_diameter), 0, corner_diameter, corner_diameter)
+            rect_bl = New Rectangle(0, (height - corner_diameter), corner_diameter, corner_diameter)
+            rect_br = New Rectangle((width - corner_diameter), (height - corner_diameter), corner_diameter, corner_diameter)
 
 
             'Define the strip
-            rect_mid = New Rectangle(0, corner_diameter, width, (height - (2 * corner_diameter)))
+            rect_mid = New Rectangle(0, corner_radius, width, (height - (2 * corner_radius)))
             'begin constructing the path
             path = New GraphicsPath(System.Drawing.Drawing2D.FillMode.Winding)
 
@@ -246,7 +246,7 @@ Public Class Form1
         ' 2 : round the upper right region
         ' 3 : round the lower left region
         ' 4 : round the lower right region
-        Dim corner_radius As Integer = 0
+        Dim corner_diameter As Integer = 0
         Dim const_corner_radius As Integer = NumericUpDown1.Value
         Dim rect_tl As New Rectangle           ' arc # 1
         Dim rect_tr As New Rectangle           ' arc # 2
@@ -258,9 +258,9 @@ Public Class Form1
 
             'percentage of the shorter dimension of the picture
             If width > height Then
-                corner_radius = (TextBox1.Text * height / 100)
+                corner_diameter = (TextBox1.Text * height / 100)
             Else
-                corner_radius = (TextBox1.Text * width / 100)
+                corner_diameter = (TextBox1.Text * width / 100)
             End If
 
 
@@ -268,14 +268,14 @@ Public Class Form1
             'AddArc uses an elliptical corner equal to the rectangle,
             'so a square rectangle gives a circular corner
 
-            rect_tl = New Rectangle(0, 0, corner_radius, corner_radius)
-            rect_tr = New Rectangle((width - corner_radius), 0, corner_radius, corner_radius)
-            rect_bl = New Rectangle(0, (height - corner_radius), corner_radius, corner_radius)
-            rect_br = New Rectangle((width - corner_radius), (height - corner_radius), corner_radius, corner_radius)
+            rect_tl = New Rectangle(0, 0, corner_diameter, corner_diameter)
+            rect_tr = New Rectangle((width - corner_diameter), 0, corner_diameter, corner_diameter)
+            rect_bl = New Rectangle(0, (height - corner_diameter), corner_diameter, corner_diameter)
+            rect_br = New Rectangle((width - corner_diameter), (height - corner_diameter), corner_diameter, corner_diameter)
 
 
             'Define the strip
-            rect_mid = New Rectangle(0, corner_radius / 2, width, (height - corner_radius))
+            rect_mid = New Rectangle(0, corner_diameter / 2, width, (height - corner_diameter))
             'begin constructing the path
             path = New GraphicsPath(System.Drawing.Drawing2D.FillMode.Winding)
 
