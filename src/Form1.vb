@@ -497,29 +497,29 @@ Public Class Form1
         Dim neworiginaldata As Bitmap = Nothing
         Dim pathOnly As String = ""
         Dim fullOutPath As String = ""
-        Dim jgpEncoder As System.Drawing.Imaging.ImageCodecInfo
+        Dim jpegEncoder As System.Drawing.Imaging.ImageCodecInfo
         Dim myEncoderParameters As System.Drawing.Imaging.EncoderParameters
         Dim qualityParameter As System.Drawing.Imaging.EncoderParameter
-        Dim myEncoder As System.Drawing.Imaging.Encoder
-        Dim myEncoder2 As System.Drawing.Imaging.Encoder
+        Dim qualityEncoder As System.Drawing.Imaging.Encoder
+        Dim compressionEncoder As System.Drawing.Imaging.Encoder
         Dim compressionParameter As System.Drawing.Imaging.EncoderParameter
 
-        jgpEncoder = GetEncoder(System.Drawing.Imaging.ImageFormat.Jpeg)
+        jpegEncoder = GetEncoder(System.Drawing.Imaging.ImageFormat.Jpeg)
 
         ' Create an Encoder object based on the GUID 
 
         ' for the Quality parameter category.
-        myEncoder = System.Drawing.Imaging.Encoder.Quality
+        qualityEncoder = System.Drawing.Imaging.Encoder.Quality
         ' for the Compression parameter category.
-        myEncoder2 = System.Drawing.Imaging.Encoder.Compression
+        compressionEncoder = System.Drawing.Imaging.Encoder.Compression
         ' Create an EncoderParameters object. 
 
         'must set the two elements I want, so there must be two elements!
         myEncoderParameters = New System.Drawing.Imaging.EncoderParameters(2)
 
         ' Quality and compression come from settings and apply only to JPEG output.
-        qualityParameter = New System.Drawing.Imaging.EncoderParameter(myEncoder, CLng(My.Settings.JPEG_quality))
-        compressionParameter = New System.Drawing.Imaging.EncoderParameter(myEncoder2, CLng(My.Settings.JPEG_compression))
+        qualityParameter = New System.Drawing.Imaging.EncoderParameter(qualityEncoder, CLng(My.Settings.JPEG_quality))
+        compressionParameter = New System.Drawing.Imaging.EncoderParameter(compressionEncoder, CLng(My.Settings.JPEG_compression))
         Try
 
             If SamePath = True Then
@@ -559,12 +559,12 @@ Public Class Form1
                     Case save_dialog.FileFormat.Same
 
                         If System.IO.Path.GetExtension(fullOutPath).ToLower = ".jpg" Or System.IO.Path.GetExtension(fullOutPath).ToLower = ".jpeg" Then
-                            neworiginaldata.Save(fullOutPath, jgpEncoder, myEncoderParameters)
+                            neworiginaldata.Save(fullOutPath, jpegEncoder, myEncoderParameters)
                         Else
                             neworiginaldata.Save(fullOutPath)
                         End If
                     Case save_dialog.FileFormat.Jpeg
-                        neworiginaldata.Save(fullOutPath, jgpEncoder, myEncoderParameters)
+                        neworiginaldata.Save(fullOutPath, jpegEncoder, myEncoderParameters)
                     Case save_dialog.FileFormat.Gif
                         neworiginaldata.Save(fullOutPath, System.Drawing.Imaging.ImageFormat.Gif)
                     Case save_dialog.FileFormat.Png
@@ -578,8 +578,8 @@ Public Class Form1
             If neworiginaldata IsNot Nothing Then neworiginaldata.Dispose()
 
 
-        Catch Excepion As Exception
-            System.Diagnostics.Debug.WriteLine(Excepion.Message)
+        Catch ex As Exception
+            System.Diagnostics.Debug.WriteLine(ex.Message)
         End Try
 
     End Sub
