@@ -28,32 +28,21 @@ Public Class Form1
 
 #Region "CorePicRoundMenu"
     Private Sub RoundPicture()
-        Dim bit As Bitmap = Nothing
-        Dim AllowedExtensions As New ArrayList()
-        Dim ImageData() As Byte = Nothing
-        Dim Picture As System.Windows.Controls.Image = New System.Windows.Controls.Image()
-        Dim bmpSource As BitmapSource = Nothing
-        Dim bmp As New BitmapImage()
-        Dim bmpCr As CroppedBitmap = Nothing
-        Dim geopath As System.Windows.Media.PathGeometry = Nothing
-        Dim pthFigure As System.Windows.Media.PathFigure = Nothing
-        Dim pth As System.Windows.Shapes.Path = Nothing
-        Dim mreza As System.Windows.Controls.Grid = New System.Windows.Controls.Grid
-        Dim tmp As Bitmap = Nothing
+        Dim files As New ArrayList()
 
         Try
-            AllowedExtensions.Clear()
+            files.Clear()
 
             If mode = MyMode.SingleFile Then
-                AllowedExtensions.Add(selected_file)
+                files.Add(selected_file)
             Else
                 ' Only the top folder is searched, with the single pattern from settings.
                 For Each soub As String In Directory.GetFiles(selected_path, My.Settings.AllowedTypes)
-                    AllowedExtensions.Add(soub)
+                    files.Add(soub)
                 Next
             End If
-            For Each Soubor As String In AllowedExtensions
-                tmp = GetRoundedBitmap(Soubor)
+            For Each Soubor As String In files
+                GetRoundedBitmap(Soubor)
             Next
 
             status.Text = "Hotovo."
@@ -82,7 +71,7 @@ Public Class Form1
         ' size is unchanged.
         RoundedImage = New Bitmap(b.Width + (2 * BorderWidth), b.Height + (2 * BorderWidth))
         g = Graphics.FromImage(RoundedImage)
-        Dim BorderPath As New GraphicsPath  'a path object
+        Dim BorderPath As GraphicsPath  'a path object
         Try
             BorderPath = BuildPath(b.Width, b.Height)
             If BorderPath Is Nothing Then
@@ -247,7 +236,6 @@ Public Class Form1
         ' 3 : round the lower left region
         ' 4 : round the lower right region
         Dim corner_diameter As Integer = 0
-        Dim const_corner_radius As Integer = NumericUpDown1.Value
         Dim rect_tl As New Rectangle           ' arc # 1
         Dim rect_tr As New Rectangle           ' arc # 2
         Dim rect_bl As New Rectangle           ' arc # 3
@@ -431,7 +419,6 @@ Public Class Form1
 
     Private Sub SaveToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripMenuItem.Click
         Dim files As New ArrayList()
-        Dim BackgroundBitmap As Bitmap = Nothing
         files.Clear()
 
         Dim dlg As New save_dialog
@@ -487,8 +474,6 @@ Public Class Form1
         TaskPane1.Enabled = True
         progres.Value = 0
         status.Text = "Finished."
-
-        If Not BackgroundBitmap Is Nothing Then BackgroundBitmap.Dispose()
 
     End Sub
 
