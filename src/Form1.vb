@@ -288,17 +288,17 @@ Public Class Form1
 #End Region
 
 #Region "Vystup IMG"
-    Private Function GetEncodedImageData(ByVal ImageData As System.Windows.Controls.Image) As Byte()
+    Private Function GetEncodedImageData(ByVal ImageControl As System.Windows.Controls.Image) As Byte()
         'returns JPG versions of what's in the ImageControl, so you can save to disk
         Dim returnData As Byte() = Nothing
         Dim encoder As New JpegBitmapEncoder
         Dim stream As New MemoryStream
         Dim br As BinaryReader = Nothing
         Try
-            If Not (ImageData Is Nothing) Then
+            If Not (ImageControl Is Nothing) Then
                 ' If the source is not a BitmapSource, DirectCast throws, and the method returns
                 ' Nothing.
-                encoder.Frames.Add(BitmapFrame.Create(DirectCast(ImageData.Source, BitmapSource)))
+                encoder.Frames.Add(BitmapFrame.Create(DirectCast(ImageControl.Source, BitmapSource)))
                 encoder.Save(stream)
                 ' Save leaves the stream positioned at its end, so it must be rewound before
                 ' reading.
@@ -371,7 +371,7 @@ Public Class Form1
     Private Sub ChangeMode()
 
 
-        Dim provide_file As String() = Nothing
+        Dim folder_files As String() = Nothing
 
         Select Case mode
             Case MyMode.SingleFile
@@ -385,9 +385,9 @@ Public Class Form1
                 Me.Text = String.Format("{0} - {1}", My.Application.Info.ProductName, selected_file)
             Case MyMode.BatchMode
                 If selected_path = "" Then Exit Sub
-                provide_file = Directory.GetFiles(selected_path, My.Settings.AllowedTypes)
+                folder_files = Directory.GetFiles(selected_path, My.Settings.AllowedTypes)
                 ' An empty folder leaves the previous selected_file in place for the preview.
-                If Not provide_file.Length = 0 Then selected_file = provide_file(0)
+                If Not folder_files.Length = 0 Then selected_file = folder_files(0)
                 status.Text = String.Format("Found {0} file(s)", Directory.GetFiles(selected_path, My.Settings.AllowedTypes).Length)
                 ToolTip1.SetToolTip(StatusStrip1, selected_path)
                 Me.Text = String.Format("{0} - {1}", My.Application.Info.ProductName, selected_path)
