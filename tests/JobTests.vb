@@ -1,5 +1,5 @@
-' One test a job of JOBS.md, through Form1 as the program joins it. Copy (8), paste of a picture (9)
-' and the homepage (12) have none: Debian's Mono carries no pictures on the clipboard and can't open an address.
+' One test for each thing a user does, through Form1 as the program joins it. Copy, paste of a picture
+' and the homepage have none: Debian's Mono carries no pictures on the clipboard and can't open an address.
 Public Class JobTests
     Inherits Harness
 
